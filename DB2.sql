@@ -1,1 +1,13 @@
 CREATE TABLE aplic (ID INTEGER PRIMARY KEY AUTOINCREMENT, Instbroj TEXT, Instkey TEXT, Status INTEGER);
+CREATE TABLE Partneri (ID INTEGER PRIMARY KEY AUTOINCREMENT, Naziv TEXT, Adresa TEXT, Grad TEXT, Županija TEXT, OIBMB TEXT, Tel TEXT, Fax TEXT, email TEXT, mob TEXT, Kontaktosoba TEXT);
+CREATE TABLE Osnovnipodaci (ID INTEGER PRIMARY KEY AUTOINCREMENT, Brojprojekta TEXT, Investitor INTEGER, Vrstaprojekta INTEGER, Tipobjekta INTEGER, Period INTEGER, ZOP TEXT, Brojugovora TEXT, Statusugovora INTEGER, Idejniugovor CURRENCY, Glavniugovor CURRENCY, Izvedbeniugovor CURRENCY, Vrijednostugovora CURRENCY, Brojponude TEXT, Cijenagradnje CURRENCY, Povrsina CURRENCY, Vrijednostinvesticije CURRENCY, Postotak CURRENCY, Cijenapom2 CURRENCY, Opis TEXT, Isplativost CURRENCY, Rez2 TEXT, Rez3 TEXT, Rez4 TEXT, Rez5 TEXT, Rez6 TEXT, Rez7 TEXT, troskovaprojekta CURRENCY);
+CREATE TABLE Djelatnici (ID INTEGER PRIMARY KEY AUTOINCREMENT, Imeiprezime TEXT);
+CREATE TABLE djelatnicinaprojektu (ID INTEGER PRIMARY KEY AUTOINCREMENT, idprojekta INTEGER, djelatnika INTEGER, brojsati INTEGER, vrijednostsata INTEGER, ukupnodjelatnik INTEGER);
+CREATE TABLE trosdjel2 (ID INTEGER PRIMARY KEY AUTOINCREMENT, idprojekta INTEGER, datum DATETIME, sati INTEGER, djelatnik INTEGER, opis TEXT);
+CREATE TABLE Troskovidjelatnika (ID INTEGER PRIMARY KEY AUTOINCREMENT, ProjektID INTEGER,
+ Djelatnik1 INTEGER, Djelatnik2 INTEGER, Djelatnik3 INTEGER, Djelatnik4 INTEGER, Djelatnik5 INTEGER, Djelatnik6 INTEGER, Djelatnik7 INTEGER, Djelatnik8 INTEGER, Djelatnik9 INTEGER, Djelatnik10 INTEGER,
+ Djelatnik11 INTEGER, Djelatnik12 INTEGER, Djelatnik13 INTEGER, Djelatnik14 INTEGER, Djelatnik15 INTEGER, Djelatnik16 INTEGER, Djelatnik17 INTEGER, Djelatnik18 INTEGER, Djelatnik19 INTEGER, Djelatnik20 INTEGER,
+ Iznos1 CURRENCY, Iznos2 CURRENCY, Iznos3 CURRENCY, Iznos4 CURRENCY, Iznos5 CURRENCY, Iznos6 CURRENCY, Iznos7 CURRENCY, Iznos8 CURRENCY, Iznos9 CURRENCY, Iznos10 CURRENCY,
+ Iznos11 CURRENCY, Iznos12 CURRENCY, Iznos13 CURRENCY, Iznos14 CURRENCY, Iznos15 CURRENCY, Iznos16 CURRENCY, Iznos17 CURRENCY, Iznos18 CURRENCY, Iznos19 CURRENCY, Iznos20 CURRENCY, Ukupno CURRENCY,
+ Brojdana1 CURRENCY, Brojdana2 CURRENCY, Brojdana3 CURRENCY, Brojdana4 CURRENCY, Brojdana5 CURRENCY, Brojdana6 CURRENCY, Brojdana7 CURRENCY, Brojdana8 CURRENCY, Brojdana9 CURRENCY, Brojdan10 CURRENCY,
+ Brojdana11 CURRENCY, Brojdana12 CURRENCY, Brojdana13 CURRENCY, Brojdana14 CURRENCY, Brojdana15 CURRENCY, Brojdana16 CURRENCY, Brojdana17 CURRENCY, Brojdana18 CURRENCY, Brojdana19 CURRENCY, Brojdana20 CURRENCY);

@@ -189,8 +189,10 @@ Partial Class Form1
         '
         'DjelatnicinaprojektuBindingSource
         '
-        Me.DjelatnicinaprojektuBindingSource.DataMember = "Osnovnipodaci_djelatnicinaprojektu"
+        ' DataSource before DataMember: Mono's BindingSource drops a DataMember that its parent, not yet
+        ' initialised, does not list.
         Me.DjelatnicinaprojektuBindingSource.DataSource = Me.OsnovnipodaciBindingSource
+        Me.DjelatnicinaprojektuBindingSource.DataMember = "Osnovnipodaci_djelatnicinaprojektu"
         '
         'DjelatnicinaprojektuDataGridView
         '

@@ -14,6 +14,10 @@ Public Class Form1
         Me.DjelatniciTableAdapter.Fill(Me.DB2DataSet.Djelatnici)
         Me.OsnovnipodaciTableAdapter.FillByosnovnipodaci(Me.DB2DataSet.Osnovnipodaci)
         Me.TroskovidjelatnikaTableAdapter.FillByID(Me.DB2DataSet.Troskovidjelatnika, 19)
+        ' Mono's DataGridView maps its columns only when its data source is set, and the staff list
+        ' had no columns to map before the projects were filled: set it again.
+        DjelatnicinaprojektuDataGridView.DataSource = Nothing
+        DjelatnicinaprojektuDataGridView.DataSource = DjelatnicinaprojektuBindingSource
         Label7.Text = ""
 
     End Sub

@@ -11,41 +11,11 @@ Namespace DB2DataSetTableAdapters
     Partial Public Class TableAdapterManager
         Inherits Global.System.ComponentModel.Component
         
-        Private _updateOrder As UpdateOrderOption
-        
-        Private _aplicTableAdapter As aplicTableAdapter
-        
-        Private _backupDataSetBeforeUpdate As Boolean
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property UpdateOrder() As UpdateOrderOption
-            Get
-                Return Me._updateOrder
-            End Get
-            Set
-                Me._updateOrder = value
-            End Set
-        End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property aplicTableAdapter() As aplicTableAdapter
-            Get
-                Return Me._aplicTableAdapter
-            End Get
-            Set
-                Me._aplicTableAdapter = value
-            End Set
-        End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property BackupDataSetBeforeUpdate() As Boolean
-            Get
-                Return Me._backupDataSetBeforeUpdate
-            End Get
-            Set
-                Me._backupDataSetBeforeUpdate = value
-            End Set
-        End Property
         
         '''<summary>
         '''Update all changes to the dataset.
@@ -59,8 +29,8 @@ Namespace DB2DataSetTableAdapters
                 Return 0
             End If
             Dim result As Integer = 0
-            If (Not (Me._aplicTableAdapter) Is Nothing) Then
-                result = (result + Me._aplicTableAdapter.Update(dataSet))
+            If (Not (Me.aplicTableAdapter) Is Nothing) Then
+                result = (result + Me.aplicTableAdapter.Update(dataSet))
             End If
             Return result
         End Function

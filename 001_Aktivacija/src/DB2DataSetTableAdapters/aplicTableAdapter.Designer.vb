@@ -17,8 +17,6 @@ Namespace DB2DataSetTableAdapters
         
         Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
         
-        Private _clearBeforeFill As Boolean
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
             Get
@@ -49,15 +47,7 @@ Namespace DB2DataSetTableAdapters
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitAdapter()
