@@ -9,8 +9,6 @@ Namespace Global.System.Data.OleDb
     Public Enum OleDbType
         [Integer]
         Currency
-        [Date]
-        WChar
     End Enum
 
     Public Class OleDbConnection
@@ -66,6 +64,9 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbParameter
+        Public Sub New()
+        End Sub
+
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
             Me.SourceColumn = sourceColumn
             Me.SourceVersion = sourceVersion
@@ -73,8 +74,8 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Property Value As Object
-        Public ReadOnly Property SourceColumn As String
-        Public ReadOnly Property SourceVersion As DataRowVersion
+        Public Property SourceColumn As String
+        Public Property SourceVersion As DataRowVersion = DataRowVersion.Current
     End Class
 
     Public Class OleDbDataAdapter

@@ -61,12 +61,11 @@ Namespace DB2DataSetTableAdapters
                 Return 0
             End If
             Dim result As Integer = 0
-            If (Not (Me.OsnovnipodaciTableAdapter) Is Nothing) Then
-                result = (result + Me.OsnovnipodaciTableAdapter.Update(dataSet))
-            End If
-            If (Not (Me.DjelatniciTableAdapter) Is Nothing) Then
-                result = (result + Me.DjelatniciTableAdapter.Update(dataSet))
-            End If
+            For Each adapter As DB2TableAdapter In {Me.OsnovnipodaciTableAdapter, Me.DjelatniciTableAdapter, Me.PartneriTableAdapter, Me.djelatnicinaprojektuTableAdapter, Me.trosdjel2TableAdapter}
+                If (Not (adapter) Is Nothing) Then
+                    result = (result + adapter.Update(dataSet))
+                End If
+            Next
             If (Not (Me.TroskovidjelatnikaTableAdapter) Is Nothing) Then
                 result = (result + Me.TroskovidjelatnikaTableAdapter.Update(dataSet))
             End If
