@@ -55,11 +55,15 @@ Namespace Global.System.Data.OleDb
         Public ReadOnly Property Parameters As New Generic.List(Of OleDbParameter)
 
         Public Function ExecuteNonQuery() As Integer
-            Return Connection.Prepare(Me).ExecuteNonQuery()
+            Using sqlite As SqliteCommand = Connection.Prepare(Me)
+                Return sqlite.ExecuteNonQuery()
+            End Using
         End Function
 
         Public Function ExecuteScalar() As Object
-            Return Connection.Prepare(Me).ExecuteScalar()
+            Using sqlite As SqliteCommand = Connection.Prepare(Me)
+                Return sqlite.ExecuteScalar()
+            End Using
         End Function
     End Class
 
@@ -88,7 +92,7 @@ Namespace Global.System.Data.OleDb
         Public Function Fill(ByVal dataTable As DataTable) As Integer
             Return Run(SelectCommand, Function()
                                           Dim before As Integer = dataTable.Rows.Count
-                                          Using reader As IDataReader = SelectCommand.Connection.Prepare(SelectCommand).ExecuteReader()
+                                          Using sqlite As SqliteCommand = SelectCommand.Connection.Prepare(SelectCommand), reader As IDataReader = sqlite.ExecuteReader()
                                               dataTable.Load(reader)
                                           End Using
                                           Return dataTable.Rows.Count - before
