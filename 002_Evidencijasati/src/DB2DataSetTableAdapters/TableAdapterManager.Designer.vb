@@ -54,9 +54,6 @@ Namespace DB2DataSetTableAdapters
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overridable Function UpdateAll(ByVal dataSet As DB2DataSet) As Integer
-            If (dataSet Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("dataSet")
-            End If
             If (dataSet.HasChanges = false) Then
                 Return 0
             End If
