@@ -16,7 +16,7 @@ Namespace DB2DataSetTableAdapters
 
         Public Property ClearBeforeFill As Boolean = True
 
-        Friend ReadOnly Property Connection As OleDbConnection
+        Private ReadOnly Property Connection As OleDbConnection
             Get
                 If _connection Is Nothing Then
                     _connection = New OleDbConnection()
