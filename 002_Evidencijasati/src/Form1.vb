@@ -22,6 +22,15 @@ Public Class Form1
 
     End Sub
 
+    ' Mono's combo box cell shows its value as it is, not the name that the column's list gives for it: look the name up.
+    Private Sub Grid_CellFormatting(sender As System.Object, e As DataGridViewCellFormattingEventArgs) Handles OsnovnipodaciDataGridView.CellFormatting, DjelatnicinaprojektuDataGridView.CellFormatting
+        Dim column As DataGridViewComboBoxColumn = TryCast(CType(sender, DataGridView).Columns(e.ColumnIndex), DataGridViewComboBoxColumn)
+        If column Is Nothing Then Return
+        For Each item As DataRowView In CType(column.DataSource, BindingSource)
+            If item(column.ValueMember).Equals(e.Value) Then e.Value = item(column.DisplayMember) : Return
+        Next
+    End Sub
+
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
 
 

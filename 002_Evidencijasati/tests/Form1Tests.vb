@@ -21,13 +21,6 @@ Public Class Form1Tests
         Return CType(Form.Controls(name), DataGridView)
     End Function
 
-    ' The name that a combo box column stands for, looked up in the column's own list.
-    Private Shared Function Shown(ByVal cell As DataGridViewCell) As String
-        Dim column As DataGridViewComboBoxColumn = CType(cell.OwningColumn, DataGridViewComboBoxColumn)
-        Dim items As IEnumerable(Of DataRowView) = CType(column.DataSource, BindingSource).Cast(Of DataRowView)()
-        Return CStr(items.Single(Function(item) item(column.ValueMember).Equals(cell.Value))(column.DisplayMember))
-    End Function
-
     Private Sub Save(ByVal hours As String, ByVal description As String)
         Form.Controls("TextBox1").Text = hours
         Form.Controls("RichTextBox1").Text = description
@@ -39,12 +32,12 @@ Public Class Form1Tests
         Dim projects As DataGridView = Grid("OsnovnipodaciDataGridView")
         Dim staff As DataGridView = Grid("DjelatnicinaprojektuDataGridView")
         Assert.Equal({"P-01", "P-02"}, projects.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(1).Value)))
-        Assert.Equal({"Grad Split", "Luka Ploče"}, projects.Rows.Cast(Of DataGridViewRow)().Select(Function(row) Shown(row.Cells(2))))
-        Assert.Equal("Ana Anić", Shown(staff.Rows.Cast(Of DataGridViewRow)().Single().Cells(2)))
+        Assert.Equal({"Grad Split", "Luka Ploče"}, projects.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(2).FormattedValue)))
+        Assert.Equal("Ana Anić", CStr(staff.Rows.Cast(Of DataGridViewRow)().Single().Cells(2).FormattedValue))
 
         projects.CurrentCell = projects.Rows(1).Cells(1)
         Application.DoEvents()
-        Assert.Equal("Ivo Ivić", Shown(staff.Rows.Cast(Of DataGridViewRow)().Single().Cells(2)))
+        Assert.Equal("Ivo Ivić", CStr(staff.Rows.Cast(Of DataGridViewRow)().Single().Cells(2).FormattedValue))
     End Sub
 
     <Fact>
