@@ -43,8 +43,10 @@ Public Class Form1
         Dim opisrada As String
         Dim sati As String = TextBox1.Text
 
-        If sati = "" Then
+        If Not IsNumeric(sati) Then
             MsgBox("Niste unijeli radne sate!", MsgBoxStyle.OkOnly)
+        ElseIf OsnovnipodaciDataGridView.SelectedRows.Count = 0 OrElse DjelatnicinaprojektuDataGridView.SelectedRows.Count = 0 Then
+            MsgBox("Niste odabrali projekt i djelatnika!", MsgBoxStyle.OkOnly)
         Else
             Dim staribrojsati As Decimal
             Dim vrijednostsata As Decimal
@@ -68,8 +70,8 @@ Public Class Form1
                 staribrojsati = 0
             End Try
 
-            ' Prior hours plus this entry, e.g. 5 + 3 = 8.
-            brojsati = CDec(staribrojsati + CDbl(sati))
+            ' Prior hours plus this entry in whole hours, as it is logged, e.g. 5 + 3 = 8.
+            brojsati = CDec(staribrojsati + CInt(sati))
 
             DjelatnicinaprojektuTableAdapter.novibrojsatiupdate(CInt(brojsati), IDprojekta, iddjel)
 
@@ -93,7 +95,7 @@ Public Class Form1
                 brojač = 0
             End Try
 
-            ukupnosati = CDec(CDbl(sati) + brojač)
+            ukupnosati = CDec(CInt(sati) + brojač)
             Label7.Text = CStr(ukupnosati)
 
             If CDbl(Label7.Text) >= 8 Then

@@ -62,10 +62,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub NoHoursShowsTheMessageAndWritesNothing()
+    Public Sub NoHoursOrNoStaffMemberShowsTheMessageAndWritesNothing()
         Save("", "Nacrti")
+        Save("3h", "Nacrti")
+        Grid("DjelatnicinaprojektuDataGridView").ClearSelection()
+        Save("3", "Nacrti")
 
-        Assert.Equal({"Niste unijeli radne sate!"}, Support.Messages)
+        Assert.Equal({"Niste unijeli radne sate!", "Niste unijeli radne sate!", "Niste odabrali projekt i djelatnika!"}, Support.Messages)
         Assert.Equal(0L, Support.Execute("SELECT COUNT(*) FROM trosdjel2"))
         Assert.Equal(5L, Support.Execute("SELECT brojsati FROM djelatnicinaprojektu WHERE ID = 1"))
         Assert.Empty(Application.OpenForms.OfType(Of Form2)())
