@@ -54,7 +54,6 @@ Public Class Form1
             Dim ukupnosati As Decimal
             Dim brojač As Decimal
 
-            datum = CDate(Today.ToShortDateString)
             ' Both grids need a selected row. Cell 0 is the hidden project ID and cell 2 the staff
             ' ID behind the name column.
             IDprojekta = CInt(OsnovnipodaciDataGridView.SelectedRows(0).Cells(0).Value)
@@ -71,7 +70,7 @@ Public Class Form1
             End Try
 
             ' Prior hours plus this entry in whole hours, as it is logged, e.g. 5 + 3 = 8.
-            brojsati = CDec(staribrojsati + CInt(sati))
+            brojsati = staribrojsati + CInt(sati)
 
             DjelatnicinaprojektuTableAdapter.novibrojsatiupdate(CInt(brojsati), IDprojekta, iddjel)
 
@@ -95,10 +94,10 @@ Public Class Form1
                 brojač = 0
             End Try
 
-            ukupnosati = CDec(CInt(sati) + brojač)
+            ukupnosati = CInt(sati) + brojač
             Label7.Text = CStr(ukupnosati)
 
-            If CDbl(Label7.Text) >= 8 Then
+            If ukupnosati >= 8 Then
                 ' Nothing here resets the colour, so it stays red.
                 Label7.ForeColor = Color.Red
             End If
